@@ -22,6 +22,13 @@ Public Class ProgramTests
     End Function
 
     <Fact>
+    Public Sub StartShowsOneChildFormInsideTheParent()
+        Using parent = ShowParent()
+            Assert.IsType(Of ChildForm)(Assert.Single(parent.MdiChildren))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ChildPopupListsTheHeadingAndFiveInvoicesEachTimeItDropsDown()
         Using parent = ShowParent()
             Dim button = FindRibbonButton(parent.MdiChildren(0), "ChildPopup")
