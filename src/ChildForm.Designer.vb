@@ -26,7 +26,7 @@ Partial Class ChildForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim ChildTab As Infragistics.Win.UltraWinToolbars.RibbonTab = New Infragistics.Win.UltraWinToolbars.RibbonTab("ChildTab")
-        Dim ribbonGroup2 As Infragistics.Win.UltraWinToolbars.RibbonGroup = New Infragistics.Win.UltraWinToolbars.RibbonGroup("ribbonGroup1")
+        Dim ribbonGroup1 As Infragistics.Win.UltraWinToolbars.RibbonGroup = New Infragistics.Win.UltraWinToolbars.RibbonGroup("ribbonGroup1")
         Dim ChildPopupMenu As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("ChildPopup")
         Dim ChildPopupMenu1 As Infragistics.Win.UltraWinToolbars.PopupMenuTool = New Infragistics.Win.UltraWinToolbars.PopupMenuTool("ChildPopup")
         Me.UltraToolbarsManager1 = New Infragistics.Win.UltraWinToolbars.UltraToolbarsManager(Me.components)
@@ -45,10 +45,10 @@ Partial Class ChildForm
         Me.UltraToolbarsManager1.DockWithinContainer = Me
         Me.UltraToolbarsManager1.DockWithinContainerBaseType = GetType(System.Windows.Forms.Form)
         ChildTab.Caption = "ChildTab"
-        ribbonGroup2.Caption = "ribbonGroup1"
+        ribbonGroup1.Caption = "ribbonGroup1"
         ChildPopupMenu.InstanceProps.MinimumSizeOnRibbon = Infragistics.Win.UltraWinToolbars.RibbonToolSize.Large
-        ribbonGroup2.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ChildPopupMenu})
-        ChildTab.Groups.AddRange(New Infragistics.Win.UltraWinToolbars.RibbonGroup() {ribbonGroup2})
+        ribbonGroup1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ChildPopupMenu})
+        ChildTab.Groups.AddRange(New Infragistics.Win.UltraWinToolbars.RibbonGroup() {ribbonGroup1})
         Me.UltraToolbarsManager1.Ribbon.NonInheritedRibbonTabs.AddRange(New Infragistics.Win.UltraWinToolbars.RibbonTab() {ChildTab})
         Me.UltraToolbarsManager1.Ribbon.Visible = True
         Me.UltraToolbarsManager1.ShowFullMenusDelay = 500
